@@ -1,0 +1,179 @@
+Public Class Form1
+    ''' <summary>
+    ''' Counts balloon clicks. The timers start only on the first click, and btnSuivant resets it to
+    ''' 0 so the next click starts them again.
+    ''' </summary>
+    Dim j As Integer = 0
+    ''' <summary>
+    ''' Runs on every repaint of panelacceuil, not once, so these images are reassigned each time
+    ''' the start screen redraws.
+    ''' </summary>
+    Private Sub Panel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panelacceuil.Paint
+        'Chargement des images
+        panelacceuil.BackgroundImage = My.Resources.accueil
+        btnPlay.Image = My.Resources.play
+        btnQuiter.Image = My.Resources.quitter
+        Livre_defilement.BackgroundImage = My.Resources.fond
+        btnSuivant.Image = My.Resources.play_again
+        btnRejouer.Image = My.Resources.rejouer
+        btnExit.Image = My.Resources.quitter_exit
+        btnAutreNiveau.Image = My.Resources.select_another_level
+        btnJouerAutre.Image = My.Resources.jouer
+        Cadre_Autre.Image = My.Resources.orange_15
+        panelInstrument.BackgroundImage = My.Resources.liste_notes5
+        ' A Transparent back colour shows the parent's background, so pnNotes must stay inside
+        ' panelInstrument for the staff image to show behind the boxes.
+        pnNotes.Parent = panelInstrument
+        pnNotes.BackColor = Color.Transparent
+    End Sub
+    Private Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
+        'Affiche le panel Livre_defilement
+        Me.panelacceuil.Visible = False
+        Me.Livre_defilement.Visible = True
+    End Sub
+
+    Private Sub btnQuiter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuiter.Click
+        Me.Close()
+    End Sub
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+    Private Sub btnSuivant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSuivant.Click
+        'Reprendise le meme niveau
+        k = -1
+        j = 0
+        'Reinitialise le score
+        n = 0
+        NombreEssai.Text = 0
+        'Reinitialise le tableau qui indique si la case est coloriée
+        For i As Integer = 0 To 7 Step 1
+            colorier(0, i) = False
+        Next
+        'Colorie les cases a colorier
+        For i As Integer = 1 To 7 Step 1
+            ' A non-zero entry in MusicLevel is a box number; "CaseNote" plus that number must
+            ' match a label name.
+            If (MusicLevel(Level, i) <> 0) Then
+                Me.Controls("CaseNote" & MusicLevel(Level, i).ToString).BackColor = Color.DarkOrchid
+            Else
+                Me.Controls("CaseNote" & MusicLevel(Level - 1, i).ToString).BackColor = Color.Transparent
+            End If
+        Next
+        Essai.Visible = True
+        NombreEssai.Visible = True
+        Score.Visible = True
+        affichage_score.Visible = True
+        panelScore.Visible = False
+        Reponse.Visible = True
+        'Affiche l'instrument
+        panelInstrument.Visible = True
+    End Sub
+
+    Private Sub btnAutreNiveau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAutreNiveau.Click
+        'Cache le panel Score
+        panelScore.Visible = False
+
+        'Vide le tableau
+        For i As Integer = 0 To 6 Step 1
+            niveau_a_jouer(i) = 0
+        Next
+
+        'Etape 1, dispositions des cases a colorier par rapport au niveau
+        For i As Integer = 0 To 6 Step 1
+            niveau_a_jouer(i) = MusicLevel(Level, i)
+        Next
+
+        'Etape 2, gestion du niveau 1 a 6
+
+        afficher_niveau(niveau_a_jouer)
+
+
+        'Etape 2.1 le changement de niveau sur rien
+        'Réitialisation du score
+        n = 0
+        ' The tries label and n are reset together so the shown count matches the counter.
+        NombreEssai.Text = 0
+        'Affichage de l'instrument
+        panelInstrument.Visible = True
+
+        'Etape 2.2 la réinitialisation à 0 du tableau des notes colorié
+        For i As Integer = 0 To 7 Step 1
+            colorier(0, i) = False
+        Next
+        Essai.Visible = True
+        NombreEssai.Visible = True
+        affichage_score.Visible = True
+        Reponse.Visible = True
+    End Sub
+
+    Private Sub btnRejouer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRejouer.Click
+        'Acheminement vers la page réponse
+        Reponse.Visible = True
+    End Sub
+    ''' <summary>
+    ''' Each box passes its own number, 1 to 7, to colorier_case.
+    ''' </summary>
+    Private Sub CaseNote1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote1.Click
+        colorier_case(1)
+        'Si case déjà colorié rien ne se passe
+        'Sinon case colorié et incrémente le compteur
+    End Sub
+    Private Sub CaseNote2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote2.Click
+        colorier_case(2)
+    End Sub
+
+    Private Sub CaseNote3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote3.Click
+        colorier_case(3)
+
+    End Sub
+
+    Private Sub CaseNote4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote4.Click
+        colorier_case(4)
+
+    End Sub
+
+    Private Sub CaseNote5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote5.Click
+        colorier_case(5)
+
+    End Sub
+
+    Private Sub CaseNote6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote6.Click
+        colorier_case(6)
+    End Sub
+
+    Private Sub CaseNote7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote7.Click
+        colorier_case(7)
+    End Sub
+    Private Sub Case_Autre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJouerAutre.Click
+        'Bouton pour joueur le nouveau son alétoire
+        'Cache instrument
+        panelInstrument.Visible = False
+        ' The staff is hidden before the new note plays, so the answer comes from listening.
+        jouer_nouvelle_note()
+
+        'Indique que l'on joue a nouvelle note
+        rrr = 1
+
+        'Montre l'espace reponse
+        Reponse.Visible = True
+    End Sub
+    Private Sub pictureboxBallon_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pbBallon.Click
+        ' Later clicks still play the rise sound and refresh the score image without restarting
+        ' the timers.
+        If j = 0 Then
+            'Desactive l'animation de balancement ballon
+            Ballon_Timer.Enabled = True
+            'Autorise la montée du ballon
+            montee_ballon_timer.Enabled = True
+        End If
+
+        'Incrémante le compteur
+        j += 1
+
+        'Vérifie que l'on peut joueur le son du ballon a la montée
+        son_ballon_montee()
+
+        'Vérification du score qui affiche l'image de score correspondante
+        affichage_score_bouton()
+    End Sub
+End Class
