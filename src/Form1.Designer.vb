@@ -441,6 +441,7 @@ Partial Class Form1
         'montee_ballon_timer
         '
         Me.ClientSize = New System.Drawing.Size(1281, 720)
+        Me.Controls.Add(Me.panelacceuil)
         Me.Controls.Add(Me.panelMessage)
         Me.Controls.Add(Me.Reponse)
         Me.Controls.Add(Me.panelInstrument)
@@ -451,7 +452,6 @@ Partial Class Form1
         Me.Controls.Add(Me.Score)
         Me.Controls.Add(Me.Essai)
         Me.Controls.Add(Me.Livre_defilement)
-        Me.Controls.Add(Me.panelacceuil)
         Me.Font = New System.Drawing.Font("Monotype Corsiva", 15.0!, System.Drawing.FontStyle.Bold)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Form1"

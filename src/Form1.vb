@@ -5,6 +5,26 @@ Public Class Form1
     ''' </summary>
     Dim j As Integer = 0
     ''' <summary>
+    ''' The count of coloured boxes, shown in NombreEssai.
+    ''' </summary>
+    Dim n As Integer = 0
+    'Case de la note jouée, -1 quand le niveau est repris
+    Dim k As Integer = -1
+    'Vaut 1 quand une nouvelle note est jouée
+    Dim rrr As Integer = 0
+    'Indique si la case 1 a 7 est coloriée
+    Dim colorier(0, 7) As Boolean
+    ''' <summary>
+    ''' For each level, the boxes of its notes (1 = do ... 7 = si, 0 = none) at positions 0 to 6.
+    ''' Row 0 is the level before level 1: btnSuivant clears its boxes where a level has none.
+    ''' </summary>
+    Dim MusicLevel(,) As Integer = {{1, 2, 3, 4, 5, 6, 7}, {1, 2, 3, 4, 5, 0, 0}, {1, 2, 3, 4, 5, 6, 7}, _
+        {1, 2, 3, 4, 5, 6, 7}, {1, 2, 3, 4, 5, 6, 7}, {1, 2, 3, 4, 5, 6, 7}, {1, 2, 3, 4, 5, 6, 7}}
+    'Cases du niveau a jouer
+    Dim niveau_a_jouer(6) As Integer
+    'Niveau actuel, de 1 a 6 (le nom Level est celui du label level)
+    Dim niveau_actuel As Integer = 1
+    ''' <summary>
     ''' Runs on every repaint of panelacceuil, not once, so these images are reassigned each time
     ''' the start screen redraws.
     ''' </summary>
@@ -50,13 +70,13 @@ Public Class Form1
             colorier(0, i) = False
         Next
         'Colorie les cases a colorier
-        For i As Integer = 1 To 7 Step 1
+        For i As Integer = 0 To 6 Step 1
             ' A non-zero entry in MusicLevel is a box number; "CaseNote" plus that number must
             ' match a label name.
-            If (MusicLevel(Level, i) <> 0) Then
-                Me.Controls("CaseNote" & MusicLevel(Level, i).ToString).BackColor = Color.DarkOrchid
+            If (MusicLevel(niveau_actuel, i) <> 0) Then
+                pnNotes.Controls("CaseNote" & MusicLevel(niveau_actuel, i).ToString).BackColor = Color.DarkOrchid
             Else
-                Me.Controls("CaseNote" & MusicLevel(Level - 1, i).ToString).BackColor = Color.Transparent
+                pnNotes.Controls("CaseNote" & MusicLevel(niveau_actuel - 1, i).ToString).BackColor = Color.Transparent
             End If
         Next
         Essai.Visible = True
@@ -79,8 +99,9 @@ Public Class Form1
         Next
 
         'Etape 1, dispositions des cases a colorier par rapport au niveau
+        niveau_actuel = niveau_actuel Mod 6 + 1
         For i As Integer = 0 To 6 Step 1
-            niveau_a_jouer(i) = MusicLevel(Level, i)
+            niveau_a_jouer(i) = MusicLevel(niveau_actuel, i)
         Next
 
         'Etape 2, gestion du niveau 1 a 6
@@ -175,5 +196,72 @@ Public Class Form1
 
         'Vérification du score qui affiche l'image de score correspondante
         affichage_score_bouton()
+    End Sub
+    ''' <summary>
+    ''' Shows a level: each nonzero box of cases DarkOrchid, every other box Transparent, and the
+    ''' level's number in etat.
+    ''' </summary>
+    Private Sub afficher_niveau(ByVal cases() As Integer)
+        For i As Integer = 1 To 7 Step 1
+            pnNotes.Controls("CaseNote" & i).BackColor = Color.Transparent
+        Next
+        For Each numero As Integer In cases
+            If numero <> 0 Then
+                pnNotes.Controls("CaseNote" & numero).BackColor = Color.DarkOrchid
+            End If
+        Next
+        etat.Text = niveau_actuel
+    End Sub
+
+    Private Sub colorier_case(ByVal numero As Integer)
+        If colorier(0, numero) = False Then
+            pnNotes.Controls("CaseNote" & numero).BackColor = Color.SteelBlue
+            colorier(0, numero) = True
+            n += 1
+            NombreEssai.Text = n
+        End If
+    End Sub
+
+    Private Sub jouer_nouvelle_note()
+        'Tire une case du niveau actuel (0 = pas de note)
+        Randomize()
+        Do
+            k = MusicLevel(niveau_actuel, Int(Rnd() * 7))
+        Loop While k = 0
+        Dim sons() As System.IO.Stream = {My.Resources.sound_05_do, My.Resources.sound_06_re, My.Resources.sound_07_mi, _
+            My.Resources.sound_08_fa, My.Resources.sound_09_sol, My.Resources.sound_10_la, My.Resources.sound_11_si}
+        My.Computer.Audio.Play(sons(k - 1), AudioPlayMode.Background)
+    End Sub
+
+    Private Sub son_ballon_montee()
+        If montee_ballon_timer.Enabled = True Then
+            My.Computer.Audio.Play(My.Resources.ballon, AudioPlayMode.Background)
+        End If
+    End Sub
+
+    Private Sub affichage_score_bouton()
+        If n > 0 Then
+            affichage_score.Image = My.Resources.score
+        Else
+            affichage_score.Image = Nothing
+        End If
+    End Sub
+
+    Private Sub montee_ballon_timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles montee_ballon_timer.Tick
+        'Monte le ballon jusqu'en haut de son panel
+        pbBallon.Top = Math.Max(pbBallon.Top - 5, 0)
+        If pbBallon.Top = 0 Then
+            montee_ballon_timer.Enabled = False
+            Ballon_Timer.Enabled = False
+        End If
+    End Sub
+
+    Private Sub Ballon_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ballon_Timer.Tick
+        'Balance le ballon de 3 pixels a gauche puis a droite
+        If pbBallon.Left Mod 2 = 0 Then
+            pbBallon.Left += 3
+        Else
+            pbBallon.Left -= 3
+        End If
     End Sub
 End Class

@@ -185,7 +185,7 @@ Partial Public Class Form_ballonimo
         End If
         If Label_nom_note2.Text = 3 Then
             Button_note.Image = My.Resources.note_19_do
-            My.Computer.Audio.Play(My.Resources.sound_12_do, AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.sound_19_do, AudioPlayMode.Background)
         End If
     End Sub
 
