@@ -199,7 +199,7 @@ Partial Class Form1
         Me.pnNotes.Controls.Add(Me.CaseNote3)
         Me.pnNotes.Controls.Add(Me.CaseNote1)
         Me.pnNotes.Controls.Add(Me.CaseNote2)
-        Me.pnNotes.Location = New System.Drawing.Point(570, 350)
+        Me.pnNotes.Location = New System.Drawing.Point(300, 350)
         Me.pnNotes.Name = "pnNotes"
         Me.pnNotes.Size = New System.Drawing.Size(697, 105)
         Me.pnNotes.TabIndex = 71

@@ -104,10 +104,15 @@ Public Class Form1Tests
     <Fact>
     Public Sub Another_level_moves_to_the_next_and_after_6_back_to_1()
         Dim f = Ouvrir1()
+        f.btnPlay.PerformClick()
         Lever(f.CaseNote1, "Click", EventArgs.Empty)
         f.btnAutreNiveau.PerformClick()
         Assert.Equal({"2", "0"}, {f.etat.Text, f.NombreEssai.Text})
         Assert.All(Cases(f), Sub(c) Assert.Equal(Color.DarkOrchid, c))
+        For Each c As Control In f.pnNotes.Controls
+            Dim centre As Point = f.PointToClient(c.PointToScreen(New Point(c.Width \ 2, c.Height \ 2)))
+            Assert.Same(f.panelInstrument, f.GetChildAtPoint(centre, GetChildAtPointSkip.Invisible))
+        Next
         For i As Integer = 1 To 5
             f.btnAutreNiveau.PerformClick()
         Next
