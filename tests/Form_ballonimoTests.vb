@@ -10,10 +10,16 @@ Public Class Form_ballonimoTests
         Return {f.Button_C, f.Button_D, f.Button_E, f.Button_F, f.Button_G, f.Button_A, f.Button_B}
     End Function
 
-    'Anglais, fin de la presentation, puis le niveau choisi
-    Private Shared Function Jouer(f As Form_ballonimo, niveau As Integer) As Form_ballonimo
-        f.Button_anglais.PerformClick()
+    'La langue, puis la fin de la presentation
+    Private Shared Function Niveaux(f As Form_ballonimo, anglais As Boolean) As Form_ballonimo
+        If anglais Then f.Button_anglais.PerformClick() Else f.Button_français.PerformClick()
         f.Button_presentation.PerformClick()
+        Return f
+    End Function
+
+    'La langue, la fin de la presentation, puis le niveau choisi
+    Private Shared Function Jouer(f As Form_ballonimo, niveau As Integer, Optional anglais As Boolean = True) As Form_ballonimo
+        Niveaux(f, anglais)
         Dim boutons() As Button = {f.Button_niveau1, f.Button_niveau2, f.Button_niveau3, f.Button_niveau4, f.Button_niveau5, f.Button_niveau6}
         boutons(niveau - 1).PerformClick()
         Return f
@@ -68,9 +74,7 @@ Public Class Form_ballonimoTests
 
     <Fact>
     Public Sub A_level_unlocks_on_a_best_of_exactly_200_and_opens_its_game_screen()
-        Dim f = Ouvrir("200", "199")
-        f.Button_anglais.PerformClick()
-        f.Button_presentation.PerformClick()
+        Dim f = Niveaux(Ouvrir("200", "199"), True)
         Assert.True(f.Button_niveau1.Enabled AndAlso f.Button_niveau2.Enabled)
         Assert.False(f.Button_niveau3.Enabled)
         f.Button_niveau2.PerformClick()
@@ -83,10 +87,7 @@ Public Class Form_ballonimoTests
 
     <Fact>
     Public Sub Level_1_in_french_offers_do_to_sol_only()
-        Dim f = Ouvrir()
-        f.Button_français.PerformClick()
-        f.Button_presentation.PerformClick()
-        f.Button_niveau1.PerformClick()
+        Dim f = Jouer(Ouvrir(), 1, False)
         Assert.True(f.Panel_jeu.Visible AndAlso f.Panel_ballons_francais.Visible)
         Assert.False(f.Panel_ballons_english.Visible)
         Assert.Equal({True, True, True, True, True, False, False}, _
@@ -203,9 +204,7 @@ Public Class Form_ballonimoTests
 
     <Fact>
     Public Sub The_notes_list_has_headings_in_the_language_scrolls_and_goes_back()
-        Dim f = Ouvrir()
-        f.Button_français.PerformClick()
-        f.Button_presentation.PerformClick()
+        Dim f = Niveaux(Ouvrir(), False)
         f.Button_liste_notes.PerformClick()
         Assert.True(f.Panel_liste_niveaux.Visible AndAlso f.VScrollBar1.Visible)
         Assert.False(f.Panel_niveaux.Visible)
@@ -221,9 +220,7 @@ Public Class Form_ballonimoTests
 
     <Fact>
     Public Sub Quit_closes_the_program()
-        Dim f = Ouvrir()
-        f.Button_français.PerformClick()
-        f.Button_presentation.PerformClick()
+        Dim f = Niveaux(Ouvrir(), False)
         f.Button_quitter.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub
