@@ -25,8 +25,8 @@ Public Class Form1
     'Niveau actuel, de 1 a 6 (le nom Level est celui du label level)
     Dim niveau_actuel As Integer = 1
     ''' <summary>
-    ''' Runs on every repaint of panelacceuil, not once, so these images are reassigned each time
-    ''' the start screen redraws.
+    ''' Runs on the first repaint of panelacceuil only: it then unhooks itself, since each new
+    ''' image would repaint the panel again.
     ''' </summary>
     Private Sub Panel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panelacceuil.Paint
         'Chargement des images
@@ -45,6 +45,7 @@ Public Class Form1
         ' panelInstrument for the staff image to show behind the boxes.
         pnNotes.Parent = panelInstrument
         pnNotes.BackColor = Color.Transparent
+        RemoveHandler panelacceuil.Paint, AddressOf Panel5_Paint
     End Sub
     Private Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
         'Affiche le panel Livre_defilement

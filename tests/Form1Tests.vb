@@ -22,6 +22,10 @@ Public Class Form1Tests
     Public Sub The_start_screen_is_in_front_play_shows_the_book_and_quit_closes()
         Dim f = Ouvrir1()
         Assert.Equal(0, f.Controls.GetChildIndex(f.panelacceuil))
+        f.panelacceuil.Refresh()
+        Dim fond As Image = f.panelacceuil.BackgroundImage
+        f.panelacceuil.Refresh()
+        Assert.Same(fond, f.panelacceuil.BackgroundImage)
         f.btnPlay.PerformClick()
         Assert.False(f.panelacceuil.Visible)
         Assert.True(f.Livre_defilement.Visible)
