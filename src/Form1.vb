@@ -28,7 +28,7 @@ Public Class Form1
     ''' Runs on the first repaint of panelacceuil only: it then unhooks itself, since each new
     ''' image would repaint the panel again.
     ''' </summary>
-    Private Sub Panel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panelacceuil.Paint
+    Private Sub panelacceuil_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panelacceuil.Paint
         'Chargement des images
         panelacceuil.BackgroundImage = My.Resources.accueil
         btnPlay.Image = My.Resources.play
@@ -45,7 +45,7 @@ Public Class Form1
         ' panelInstrument for the staff image to show behind the boxes.
         pnNotes.Parent = panelInstrument
         pnNotes.BackColor = Color.Transparent
-        RemoveHandler panelacceuil.Paint, AddressOf Panel5_Paint
+        RemoveHandler panelacceuil.Paint, AddressOf panelacceuil_Paint
     End Sub
     Private Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
         'Affiche le panel Livre_defilement
@@ -166,7 +166,7 @@ Public Class Form1
     Private Sub CaseNote7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CaseNote7.Click
         colorier_case(7)
     End Sub
-    Private Sub Case_Autre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJouerAutre.Click
+    Private Sub btnJouerAutre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJouerAutre.Click
         'Bouton pour joueur le nouveau son alétoire
         'Cache instrument
         panelInstrument.Visible = False
