@@ -3,15 +3,15 @@ Public Class Form1
     ''' Counts balloon clicks. The timers start only on the first click, and btnSuivant resets it to
     ''' 0 so the next click starts them again.
     ''' </summary>
-    Dim j As Integer = 0
+    Dim clics_ballon As Integer = 0
     ''' <summary>
     ''' The count of coloured boxes, shown in NombreEssai.
     ''' </summary>
-    Dim n As Integer = 0
+    Dim nombre_essais As Integer = 0
     'Case de la note jouée, -1 quand le niveau est repris
-    Dim k As Integer = -1
+    Dim case_jouee As Integer = -1
     'Vaut 1 quand une nouvelle note est jouée
-    Dim rrr As Integer = 0
+    Dim nouvelle_note_jouee As Integer = 0
     'Indique si la case 1 a 7 est coloriée
     Dim colorier(0, 7) As Boolean
     ''' <summary>
@@ -61,10 +61,10 @@ Public Class Form1
     End Sub
     Private Sub btnSuivant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSuivant.Click
         'Reprendise le meme niveau
-        k = -1
-        j = 0
+        case_jouee = -1
+        clics_ballon = 0
         'Reinitialise le score
-        n = 0
+        nombre_essais = 0
         NombreEssai.Text = 0
         'Reinitialise le tableau qui indique si la case est coloriée
         For i As Integer = 0 To 7 Step 1
@@ -112,8 +112,8 @@ Public Class Form1
 
         'Etape 2.1 le changement de niveau sur rien
         'Réitialisation du score
-        n = 0
-        ' The tries label and n are reset together so the shown count matches the counter.
+        nombre_essais = 0
+        ' The tries label and nombre_essais are reset together so the shown count matches the counter.
         NombreEssai.Text = 0
         'Affichage de l'instrument
         panelInstrument.Visible = True
@@ -174,7 +174,7 @@ Public Class Form1
         jouer_nouvelle_note()
 
         'Indique que l'on joue a nouvelle note
-        rrr = 1
+        nouvelle_note_jouee = 1
 
         'Montre l'espace reponse
         Reponse.Visible = True
@@ -182,7 +182,7 @@ Public Class Form1
     Private Sub pictureboxBallon_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pbBallon.Click
         ' Later clicks still play the rise sound and refresh the score image without restarting
         ' the timers.
-        If j = 0 Then
+        If clics_ballon = 0 Then
             'Desactive l'animation de balancement ballon
             Ballon_Timer.Enabled = True
             'Autorise la montée du ballon
@@ -190,7 +190,7 @@ Public Class Form1
         End If
 
         'Incrémante le compteur
-        j += 1
+        clics_ballon += 1
 
         'Vérifie que l'on peut joueur le son du ballon a la montée
         son_ballon_montee()
@@ -218,8 +218,8 @@ Public Class Form1
         If colorier(0, numero) = False Then
             pnNotes.Controls("CaseNote" & numero).BackColor = Color.SteelBlue
             colorier(0, numero) = True
-            n += 1
-            NombreEssai.Text = n
+            nombre_essais += 1
+            NombreEssai.Text = nombre_essais
         End If
     End Sub
 
@@ -227,11 +227,11 @@ Public Class Form1
         'Tire une case du niveau actuel (0 = pas de note)
         Randomize()
         Do
-            k = MusicLevel(niveau_actuel, Int(Rnd() * 7))
-        Loop While k = 0
+            case_jouee = MusicLevel(niveau_actuel, Int(Rnd() * 7))
+        Loop While case_jouee = 0
         Dim sons() As System.IO.Stream = {My.Resources.sound_05_do, My.Resources.sound_06_re, My.Resources.sound_07_mi, _
             My.Resources.sound_08_fa, My.Resources.sound_09_sol, My.Resources.sound_10_la, My.Resources.sound_11_si}
-        My.Computer.Audio.Play(sons(k - 1), AudioPlayMode.Background)
+        My.Computer.Audio.Play(sons(case_jouee - 1), AudioPlayMode.Background)
     End Sub
 
     Private Sub son_ballon_montee()
@@ -241,7 +241,7 @@ Public Class Form1
     End Sub
 
     Private Sub affichage_score_bouton()
-        If n > 0 Then
+        If nombre_essais > 0 Then
             affichage_score.Image = My.Resources.score
         Else
             affichage_score.Image = Nothing

@@ -78,11 +78,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub Another_note_hides_the_staff_plays_a_box_of_the_level_and_shows_the_answer()
         Dim f = Ouvrir1()
-        Dim k As FieldInfo = GetType(Form1).GetField("k", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim case_jouee As FieldInfo = GetType(Form1).GetField("case_jouee", BindingFlags.NonPublic Or BindingFlags.Instance)
         f.Reponse.Visible = False
         For i As Integer = 1 To 50
             f.btnJouerAutre.PerformClick()
-            Assert.InRange(CInt(k.GetValue(f)), 1, 5)
+            Assert.InRange(CInt(case_jouee.GetValue(f)), 1, 5)
         Next
         Assert.False(f.panelInstrument.Visible)
         Assert.True(f.Reponse.Visible)
