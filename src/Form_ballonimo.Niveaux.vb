@@ -264,7 +264,6 @@ Partial Public Class Form_ballonimo
         ' Panel_liste_niveaux.Top is recomputed from the scroll value alone, ten pixels per unit
         ' and upward. For example, Value 5 gives Top = -50 and Value 0 puts the list back at Top
         ' 0.
-        Return
     End Sub
 
     'Gestion du clique sur le bouton_retour_liste_notes.
