@@ -1,6 +1,4 @@
 Partial Public Class Form_ballonimo
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' This shows and plays one sol variant. Game state such as level and note number lives in
     ''' label texts, which are compared and added as numbers through VB's run-time string

@@ -1,6 +1,4 @@
 Partial Public Class Form_ballonimo
-    Inherits System.Windows.Forms.Form
-
     'Intialise le score du niveau 6.
     Private Sub Lire_niveau6()
         'Création d'un objet StreamReader permettant la lecture du document sur le disque.

@@ -1,6 +1,4 @@
 Partial Public Class Form_ballonimo
-    Inherits System.Windows.Forms.Form
-
     Private Sub Button_quitter_Click(sender As Object, e As System.EventArgs) Handles Button_quitter.Click
         Me.Close()
     End Sub
