@@ -99,18 +99,18 @@ Public Class Form1
             niveau_a_jouer(i) = 0
         Next
 
-        'Etape 1, dispositions des cases a colorier par rapport au niveau
+        'Dispositions des cases a colorier par rapport au niveau
         niveau_actuel = niveau_actuel Mod 6 + 1
         For i As Integer = 0 To 6 Step 1
             niveau_a_jouer(i) = MusicLevel(niveau_actuel, i)
         Next
 
-        'Etape 2, gestion du niveau 1 a 6
+        'Gestion du niveau 1 a 6
 
         afficher_niveau(niveau_a_jouer)
 
 
-        'Etape 2.1 le changement de niveau sur rien
+        'Le changement de niveau sur rien
         'Réitialisation du score
         nombre_essais = 0
         ' The tries label and nombre_essais are reset together so the shown count matches the counter.
@@ -118,7 +118,7 @@ Public Class Form1
         'Affichage de l'instrument
         panelInstrument.Visible = True
 
-        'Etape 2.2 la réinitialisation à 0 du tableau des notes colorié
+        'La réinitialisation à 0 du tableau des notes colorié
         For i As Integer = 0 To 7 Step 1
             colorier(0, i) = False
         Next
